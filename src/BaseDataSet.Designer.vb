@@ -47,6 +47,172 @@ Partial Public Class BaseDataSet
         
         Private columnCodice_fornitore As Global.System.Data.DataColumn
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "AArticoli"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CodiceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodice
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Codice_a_barreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodice_a_barre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DescrizioneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescrizione
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Aliquota_IVAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAliquota_IVA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DescrizioneIvaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescrizioneIva
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Unita_di_misuraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnita_di_misura
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MagazzinoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMagazzino
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Giacenza_minimaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGiacenza_minima
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Giacenza_massimaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGiacenza_massima
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Giacenza_magazzinoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGiacenza_magazzino
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Costo_baseColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCosto_base
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Costo_altri_elementiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCosto_altri_elementi
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ValoreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValore
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TipologiaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipologia
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MarcaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMarca
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PromozioneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPromozione
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FornitoreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFornitore
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NoteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNote
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Codice_fornitoreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodice_fornitore
+            End Get
+        End Property
+        
         Public Event AArticoliRowChanging As AArticoliRowChangeEventHandler
         
         Public Event AArticoliRowChanged As AArticoliRowChangeEventHandler
