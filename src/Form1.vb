@@ -43,6 +43,8 @@ Partial Public Class Form1
         ' into the new row. A null field leaves that box as AddNew left it.
         Do While conta.Read
             ClientiBindingSource.AddNew()
+            ' Under Mono, AddNew moves to the new row only the first time.
+            ClientiBindingSource.MoveLast()
             If IsDBNull(conta.Item("codice")) = False Then Me.CodiceTextBox.Text = conta.Item("codice")
             If IsDBNull(conta.Item("nome")) = False Then Me.Ragione_socialeTextBox.Text = conta.Item("nome")
             If IsDBNull(conta.Item("indirizzo")) = False Then Me.IndirizzoTextBox.Text = conta.Item("indirizzo")
@@ -64,8 +66,9 @@ Partial Public Class Form1
             ' The stored value is converted to CheckState: 0 unchecked, 1 checked, 2
             ' indeterminate.
             Me.AutDatiPersCheckBox.CheckState = conta.Item("AutTratDati")
-            ' Validate pushes the text box edits into the row, and EndEdit commits the row to the
-            ' table. Only then does UpdateAll see it.
+            ' Validate pushes the text box edits into the row (under Mono the bindings set in
+            ' Form1_Load already have), and EndEdit commits the row to the table. Only then does
+            ' UpdateAll see it.
             Me.Validate()
             Me.ClientiBindingSource.EndEdit()
             Try
@@ -77,7 +80,7 @@ Partial Public Class Form1
                 ' Every save failure is reported as a duplicate code. Answering No stops the whole
                 ' import: rows already saved stay, and the remaining rows and tables are not
                 ' imported.
-                If MsgBox("Il codice '" & CodiceTextBox.Text & "' è già presente e non può essere importato. " & _
+                If MsgBox("Il codice '" & conta.Item("codice") & "' è già presente e non può essere importato. " & _
                      "Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, Application.ProductName) = MsgBoxResult.No Then
                     connessione.Close()
                     Exit Sub
@@ -97,6 +100,7 @@ Partial Public Class Form1
 
         Do While conta.Read
             FornitoriBindingSource.AddNew()
+            FornitoriBindingSource.MoveLast()
             If IsDBNull(conta.Item("codice")) = False Then Me.CodiceTextBox1.Text = conta.Item("codice")
             If IsDBNull(conta.Item("nome")) = False Then Me.Ragione_socialeTextBox1.Text = conta.Item("nome")
             If IsDBNull(conta.Item("indirizzo")) = False Then Me.IndirizzoTextBox1.Text = conta.Item("indirizzo")
@@ -122,7 +126,7 @@ Partial Public Class Form1
                 Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             Catch ex As Exception
                 FornitoriTableAdapter.Fill(BaseDataSet.Fornitori)
-                If MsgBox("Il codice '" & CodiceTextBox1.Text & "' è già presente e non può essere importato. " & _
+                If MsgBox("Il codice '" & conta.Item("codice") & "' è già presente e non può essere importato. " & _
                      "Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, Application.ProductName) = MsgBoxResult.No Then
                     connessione.Close()
                     Exit Sub
@@ -142,6 +146,7 @@ Partial Public Class Form1
         ' or consent flag.
         Do While conta.Read
             CollaboratoriBindingSource.AddNew()
+            CollaboratoriBindingSource.MoveLast()
             If IsDBNull(conta.Item("codice")) = False Then Me.CodiceTextBox2.Text = conta.Item("codice")
             If IsDBNull(conta.Item("nome")) = False Then Me.Ragione_socialeTextBox2.Text = conta.Item("nome")
             If IsDBNull(conta.Item("indirizzo")) = False Then Me.IndirizzoTextBox2.Text = conta.Item("indirizzo")
@@ -162,7 +167,7 @@ Partial Public Class Form1
                 Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             Catch ex As Exception
                 CollaboratoriTableAdapter.Fill(BaseDataSet.Collaboratori)
-                If MsgBox("Il codice '" & CodiceTextBox2.Text & "' è già presente e non può essere importato. " & _
+                If MsgBox("Il codice '" & conta.Item("codice") & "' è già presente e non può essere importato. " & _
                      "Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, Application.ProductName) = MsgBoxResult.No Then
                     connessione.Close()
                     Exit Sub
@@ -180,6 +185,7 @@ Partial Public Class Form1
 
         Do While conta.Read
             AArticoliBindingSource.AddNew()
+            AArticoliBindingSource.MoveLast()
             If IsDBNull(conta.Item("codice")) = False Then Me.CodiceTextBox3.Text = conta.Item("codice")
             If IsDBNull(conta.Item("barcode")) = False Then Me.Codice_a_barreTextBox.Text = conta.Item("barcode")
             If IsDBNull(conta.Item("descrizione")) = False Then Me.DescrizioneTextBox.Text = conta.Item("descrizione")
@@ -194,7 +200,7 @@ Partial Public Class Form1
                 Me.TableAdapterManager.UpdateAll(Me.BaseDataSet)
             Catch ex As Exception
                 AArticoliTableAdapter.Fill(BaseDataSet.AArticoli)
-                If MsgBox("Il codice '" & CodiceTextBox3.Text & "' è già presente e non può essere importato. " & _
+                If MsgBox("Il codice '" & conta.Item("codice") & "' è già presente e non può essere importato. " & _
                          "Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, Application.ProductName) = MsgBoxResult.No Then
                     connessione.Close()
                     Exit Sub
@@ -215,8 +221,20 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
-
+        ' Under Mono, Validate and EndEdit do not pull the boxes' values into the row, and a row's
+        ' DBNull or Boolean cannot become a CheckState: so each box writes to its row as it
+        ' changes, and the check boxes convert as .NET does (DBNull is indeterminate).
+        For Each group As Control In New Control() {GroupBox1, GroupBox2, GroupBox3, GroupBox4}
+            For Each box As Control In group.Controls
+                For Each binding As Binding In box.DataBindings
+                    binding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+                    If TypeOf box Is CheckBox Then
+                        AddHandler binding.Format, Sub(s, ev) ev.Value = If(IsDBNull(ev.Value), CheckState.Indeterminate, If(ev.Value, CheckState.Checked, CheckState.Unchecked))
+                        AddHandler binding.Parse, Sub(s, ev) ev.Value = If(ev.Value = CheckState.Indeterminate, DBNull.Value, ev.Value = CheckState.Checked)
+                    End If
+                Next
+            Next
+        Next
     End Sub
 
     Private Sub AArticoliBindingNavigatorSaveItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)

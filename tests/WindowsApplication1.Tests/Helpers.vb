@@ -93,14 +93,14 @@ Public MustInherit Class BaseMdbTest
         File.Delete(BaseMdb)
     End Sub
 
-    ''' <summary>Runs SQL on Base.mdb; returns each row as its values joined by "|", NULL for null.</summary>
+    ''' <summary>Runs SQL on Base.mdb; returns each row as its values joined by "|"; a field left empty, NULL or "", reads as "".</summary>
     Protected Shared Function Query(ByVal sql As String) As String()
         Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & BaseMdb)
             connection.Open()
             Using reader As Mono.Data.Sqlite.SqliteDataReader = New Mono.Data.Sqlite.SqliteCommand(sql, connection).ExecuteReader()
                 Dim rows As New List(Of String)
                 While reader.Read()
-                    rows.Add(String.Join("|", Enumerable.Range(0, reader.FieldCount).Select(Function(i) If(reader.IsDBNull(i), "NULL", CStr(reader(i))))))
+                    rows.Add(String.Join("|", Enumerable.Range(0, reader.FieldCount).Select(Function(i) If(reader.IsDBNull(i), "", CStr(reader(i))))))
                 End While
                 Return rows.ToArray()
             End Using

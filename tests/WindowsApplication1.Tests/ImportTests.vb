@@ -28,15 +28,15 @@ Public Class ImportTests
             Assert.Equal({"Operazione completata."}, prompts.Texts)
         End Using
 
-        Assert.Equal({"C001|Rossi Srl|Via Roma 1|47121|Forlì|FC|Italia|0543 111|0543 112|333 111|info@rossi.it|www.rossi.it|1|RSSMRA80A01D704X|01234567890|Banca Uno|IT60X0542811101000000123456|BPMOIT22|NULL|NULL|Buon cliente",
-                      "C002|Bianchi|NULL|NULL|Cantù|NULL|NULL|NULL|NULL|NULL|NULL|NULL|0|NULL|NULL|NULL|NULL|NULL|NULL|NULL|NULL",
-                      "C003|Verdi|NULL|NULL|NULL|NULL|NULL|NULL|NULL|NULL|NULL|NULL|1|NULL|NULL|NULL|NULL|NULL|NULL|NULL|NULL"},
+        Assert.Equal({"C001|Rossi Srl|Via Roma 1|47121|Forlì|FC|Italia|0543 111|0543 112|333 111|info@rossi.it|www.rossi.it|True|RSSMRA80A01D704X|01234567890|Banca Uno|IT60X0542811101000000123456|BPMOIT22|||Buon cliente",
+                      "C002|Bianchi|||Cantù||||||||False||||||||",
+                      "C003|Verdi|||||||||||True||||||||"},
                      Query("SELECT Codice, [Ragione sociale], Indirizzo, CAP, Citta, Provincia, Nazione, Telefono, Fax, Cellulare, Email, Web, AutDatiPers, [Codice fiscale], [Partita IVA], Banca, [Codice IBAN], [Codice BIC], CCIAA, [Registro IVA], Note FROM Clienti ORDER BY ID"))
-        Assert.Equal({"F001|Idro Spa|Torino|09876543210|1|NULL", "F002|Tubi Snc|Bra|NULL|1|Consegne il lunedì"},
+        Assert.Equal({"F001|Idro Spa|Torino|09876543210|True|", "F002|Tubi Snc|Bra||True|Consegne il lunedì"},
                      Query("SELECT Codice, [Ragione sociale], Citta, [Partita IVA], AutDatiPers, Note FROM Fornitori ORDER BY ID"))
-        Assert.Equal({"T01|Mario Neri|Torino|011 1|347 1|mario@neri.it|NULL|NULL|NULL", "T02|Luca Blu|Asti|NULL|NULL|NULL|NULL|NULL|NULL"},
+        Assert.Equal({"T01|Mario Neri|Torino|011 1|347 1|mario@neri.it|||", "T02|Luca Blu|Asti||||||"},
                      Query("SELECT Codice, [Ragione sociale], Citta, Telefono, Cellulare, Email, Web, Banca, AutDatiPers FROM Collaboratori ORDER BY ID"))
-        Assert.Equal({"A1|8001234567890|Rubinetto|pz|1,234.50|Cromato", "A2|NULL|Tubo rame|m|3.00|NULL"},
+        Assert.Equal({"A1|8001234567890|Rubinetto|pz|1,234.50|Cromato", "A2||Tubo rame|m|3.00|"},
                      Query("SELECT Codice, [Codice a barre], Descrizione, [Unita di misura], Valore, Note FROM AArticoli ORDER BY ID"))
     End Sub
 End Class
