@@ -66,9 +66,9 @@ Partial Public Class Form1
             ' The stored value is converted to CheckState: 0 unchecked, 1 checked, 2
             ' indeterminate.
             Me.AutDatiPersCheckBox.CheckState = conta.Item("AutTratDati")
-            ' Validate pushes the text box edits into the row (under Mono the bindings set in
-            ' Form1_Load already have), and EndEdit commits the row to the table. Only then does
-            ' UpdateAll see it.
+            ' Validate pushes the text box edits into the row, and EndEdit commits the row to the
+            ' table. Only then does UpdateAll see it.
+            WriteValues(GroupBox1)
             Me.Validate()
             Me.ClientiBindingSource.EndEdit()
             Try
@@ -120,6 +120,7 @@ Partial Public Class Form1
             If IsDBNull(conta.Item("bic")) = False Then Me.Codice_BICTextBox1.Text = conta.Item("bic")
             If IsDBNull(conta.Item("note")) = False Then Me.NoteTextBox1.Text = conta.Item("note")
             Me.AutDatiPersCheckBox1.CheckState = conta.Item("AutTratDati")
+            WriteValues(GroupBox2)
             Me.Validate()
             Me.FornitoriBindingSource.EndEdit()
             Try
@@ -161,6 +162,7 @@ Partial Public Class Form1
             If IsDBNull(conta.Item("fax")) = False Then Me.FaxTextBox2.Text = conta.Item("fax")
             If IsDBNull(conta.Item("email")) = False Then Me.EmailTextBox2.Text = conta.Item("email")
 
+            WriteValues(GroupBox3)
             Me.Validate()
             Me.CollaboratoriBindingSource.EndEdit()
             Try
@@ -194,6 +196,7 @@ Partial Public Class Form1
             ' "1.234,50" under Italian settings, and the binding then parses it back.
             If IsDBNull(conta.Item("costo")) = False Then Me.ValoreTextBox.Text = Format(conta.Item("costo"), "#,0.00")
             If IsDBNull(conta.Item("note")) = False Then Me.NoteTextBox3.Text = conta.Item("note")
+            WriteValues(GroupBox4)
             Me.Validate()
             Me.AArticoliBindingSource.EndEdit()
             Try
@@ -221,18 +224,22 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Under Mono, Validate and EndEdit do not pull the boxes' values into the row, and a row's
-        ' DBNull or Boolean cannot become a CheckState: so each box writes to its row as it
-        ' changes, and the check boxes convert as .NET does (DBNull is indeterminate).
-        For Each group As Control In New Control() {GroupBox1, GroupBox2, GroupBox3, GroupBox4}
-            For Each box As Control In group.Controls
-                For Each binding As Binding In box.DataBindings
-                    binding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
-                    If TypeOf box Is CheckBox Then
-                        AddHandler binding.Format, Sub(s, ev) ev.Value = If(IsDBNull(ev.Value), CheckState.Indeterminate, If(ev.Value, CheckState.Checked, CheckState.Unchecked))
-                        AddHandler binding.Parse, Sub(s, ev) ev.Value = If(ev.Value = CheckState.Indeterminate, DBNull.Value, ev.Value = CheckState.Checked)
-                    End If
-                Next
+        ' Mono cannot turn a row's DBNull or Boolean into a CheckState, nor a CheckState back: the
+        ' check boxes convert as .NET does (DBNull is indeterminate).
+        For Each box As CheckBox In New CheckBox() {AutDatiPersCheckBox, AutDatiPersCheckBox1, AutDatiPersCheckBox2}
+            AddHandler box.DataBindings(0).Format, Sub(s, ev) ev.Value = If(IsDBNull(ev.Value), CheckState.Indeterminate, If(ev.Value, CheckState.Checked, CheckState.Unchecked))
+            AddHandler box.DataBindings(0).Parse, Sub(s, ev) ev.Value = If(ev.Value = CheckState.Indeterminate, DBNull.Value, ev.Value = CheckState.Checked)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Writes each box of the group into the current row, as .NET's Validate and EndEdit do and
+    ''' Mono's do not.
+    ''' </summary>
+    Private Sub WriteValues(ByVal group As Control)
+        For Each box As Control In group.Controls
+            For Each binding As Binding In box.DataBindings
+                binding.WriteValue()
             Next
         Next
     End Sub

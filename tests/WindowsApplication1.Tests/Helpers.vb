@@ -93,11 +93,11 @@ Public MustInherit Class BaseMdbTest
         File.Delete(BaseMdb)
     End Sub
 
-    ''' <summary>Runs SQL on Base.mdb; returns each row as its values joined by "|"; a field left empty, NULL or "", reads as "".</summary>
-    Protected Shared Function Query(ByVal sql As String) As String()
+    ''' <summary>Runs SQL on Base.mdb; returns each row read as its values joined by "|"; a field left empty, NULL or "", reads as "".</summary>
+    Protected Shared Function Sql(ByVal text As String) As String()
         Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & BaseMdb)
             connection.Open()
-            Using reader As Mono.Data.Sqlite.SqliteDataReader = New Mono.Data.Sqlite.SqliteCommand(sql, connection).ExecuteReader()
+            Using reader As Mono.Data.Sqlite.SqliteDataReader = New Mono.Data.Sqlite.SqliteCommand(text, connection).ExecuteReader()
                 Dim rows As New List(Of String)
                 While reader.Read()
                     rows.Add(String.Join("|", Enumerable.Range(0, reader.FieldCount).Select(Function(i) If(reader.IsDBNull(i), "", CStr(reader(i))))))
@@ -125,13 +125,16 @@ Friend Class Prompts
 
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
         For Each box As Form In Application.OpenForms
-            If box.GetType().Name = "MessageBoxForm" AndAlso box IsNot answered Then
-                answered = box
-                Texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
-                Dim answer As String = If(answers.Count > 0, answers.Dequeue(), "OK")
-                box.Controls.OfType(Of Button)().First(Function(b) b.Text = answer).PerformClick()
-                Exit For
-            End If
+            If box.GetType().Name <> "MessageBoxForm" OrElse box Is answered Then Continue For
+            Dim answer As String = If(answers.Count > 0, answers.Peek(), "OK")
+            ' The buttons appear once the box is laid out.
+            Dim button As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = answer)
+            If button Is Nothing Then Exit For
+            answered = box
+            If answers.Count > 0 Then answers.Dequeue()
+            Texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+            button.PerformClick()
+            Exit For
         Next
     End Sub
 
