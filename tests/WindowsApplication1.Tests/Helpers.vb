@@ -1,6 +1,9 @@
 Imports System.IO
 Imports System.Runtime.InteropServices
 
+' The tests share Base.mdb beside the test host, and one X display.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>Writes the old program's Paradox tables, through pxlib, for the import to read.</summary>
 Friend Module Paradox
     <DllImport("libpx.so.0")> Private Function PX_new() As IntPtr
