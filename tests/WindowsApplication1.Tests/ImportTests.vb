@@ -36,7 +36,7 @@ Public Class ImportTests
                      Sql("SELECT Codice, [Ragione sociale], Citta, [Partita IVA], AutDatiPers, Note FROM Fornitori ORDER BY ID"))
         Assert.Equal({"T01|Mario Neri|Torino|011 1|347 1|mario@neri.it|||", "T02|Luca Blu|Asti||||||"},
                      Sql("SELECT Codice, [Ragione sociale], Citta, Telefono, Cellulare, Email, Web, Banca, AutDatiPers FROM Collaboratori ORDER BY ID"))
-        Assert.Equal({"A1|8001234567890|Rubinetto|pz|1,234.50|Cromato", "A2||Tubo rame|m|3.00|"},
+        Assert.Equal({"A1|8001234567890|Rubinetto|pz|" & Format(1234.5, "#,0.00") & "|Cromato", "A2||Tubo rame|m|" & Format(3.0, "#,0.00") & "|"},
                      Sql("SELECT Codice, [Codice a barre], Descrizione, [Unita di misura], Valore, Note FROM AArticoli ORDER BY ID"))
     End Sub
 
