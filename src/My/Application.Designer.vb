@@ -4,7 +4,6 @@ Option Explicit On
 
 Namespace My
 
-    'NOTA: questo file è generato automaticamente. Non modificarlo direttamente.
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _

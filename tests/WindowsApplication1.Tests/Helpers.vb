@@ -96,11 +96,16 @@ Public MustInherit Class BaseMdbTest
         File.Delete(BaseMdb)
     End Sub
 
-    ''' <summary>Runs SQL on Base.mdb; returns each row read as its values joined by "|"; a field left empty, NULL or "", reads as "".</summary>
-    Protected Shared Function Sql(ByVal text As String) As String()
+    ''' <summary>Runs SQL on Base.mdb, its values as "?" parameters; returns each row read as its
+    ''' values joined by "|", a field left empty (NULL or "") as "".</summary>
+    Protected Shared Function Sql(ByVal text As String, ByVal ParamArray values As Object()) As String()
         Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & BaseMdb)
             connection.Open()
-            Using reader As Mono.Data.Sqlite.SqliteDataReader = New Mono.Data.Sqlite.SqliteCommand(text, connection).ExecuteReader()
+            Dim command As New Mono.Data.Sqlite.SqliteCommand(text, connection)
+            For Each value As Object In values
+                command.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter() With {.Value = value})
+            Next
+            Using reader As Mono.Data.Sqlite.SqliteDataReader = command.ExecuteReader()
                 Dim rows As New List(Of String)
                 While reader.Read()
                     rows.Add(String.Join("|", Enumerable.Range(0, reader.FieldCount).Select(Function(i) If(reader.IsDBNull(i), "", CStr(reader(i))))))

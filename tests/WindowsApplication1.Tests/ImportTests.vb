@@ -58,8 +58,10 @@ Public Class ImportTests
 
     <Fact>
     Public Sub Avvia_ARefusedCodeIsNamedAndYesGoesOnWithTheNextRows()
-        Sql("INSERT INTO Clienti (Codice) VALUES ('X01'); INSERT INTO Fornitori (Codice) VALUES ('F0');" &
-            "INSERT INTO Collaboratori (Codice) VALUES ('T0'); INSERT INTO AArticoli (Codice) VALUES ('A0')")
+        Sql("INSERT INTO Clienti (Codice) VALUES (?)", "X01")
+        Sql("INSERT INTO Fornitori (Codice) VALUES (?)", "F0")
+        Sql("INSERT INTO Collaboratori (Codice) VALUES (?)", "T0")
+        Sql("INSERT INTO AArticoli (Codice) VALUES (?)", "A0")
         Dim program As String = NewInstallation()
         Dim dati As String = Path.Combine(Path.GetDirectoryName(program), "Dati")
         WriteTable(Path.Combine(dati, "clienti.db"), Anagrafica, Soggetto("C001"), Soggetto("C002"), Soggetto("C002"), Soggetto("C003"))

@@ -29,7 +29,7 @@ Public Class TableAdapterManagerTests
 
     <Fact>
     Public Sub UpdateAll_KeepsNothingOfASaveThatFails()
-        Sql("INSERT INTO Fornitori (Codice) VALUES ('F1')")
+        Sql("INSERT INTO Fornitori (Codice) VALUES (?)", "F1")
 
         Assert.ThrowsAny(Of Exception)(Function() Manager(BaseMdb, BaseMdb).UpdateAll(Changes()))
         Assert.Empty(Sql("SELECT Codice FROM Clienti"))
