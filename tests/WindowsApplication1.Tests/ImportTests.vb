@@ -10,10 +10,10 @@ Public Class ImportTests
         WriteTable(Path.Combine(dati, "CLIENTI.DB"), Anagrafica,
             New Object() {"C001", "Rossi Srl", "Via Roma 1", "47121", "Forlì", "FC", "Italia", "RSSMRA80A01D704X", "01234567890", "0543 111", "333 111", "0543 112", "info@rossi.it", "www.rossi.it", "Banca Uno", "IT60X0542811101000000123456", "BPMOIT22", "Buon cliente", 1S},
             New Object() {"C002", "Bianchi", Nothing, Nothing, "Cantù", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, 0S},
-            New Object() {"C003", "Verdi", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, 1S})
+            New Object() {"C003", "Verdi", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing})
         WriteTable(Path.Combine(dati, "fornitori.db"), Anagrafica,
             New Object() {"F001", "Idro Spa", "Via Po 2", "10121", "Torino", "TO", "Italia", Nothing, "09876543210", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, 1S},
-            New Object() {"F002", "Tubi Snc", Nothing, Nothing, "Bra", "CN", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Consegne il lunedì", 1S})
+            New Object() {"F002", "Tubi Snc", Nothing, Nothing, "Bra", "CN", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Consegne il lunedì", Nothing})
         WriteTable(Path.Combine(dati, "tecnici.db"), Tecnici,
             New Object() {"T01", "Mario Neri", "Via Po 3", "10122", "Torino", "TO", "Italia", Nothing, Nothing, "011 1", "347 1", Nothing, "mario@neri.it"},
             New Object() {"T02", "Luca Blu", Nothing, Nothing, "Asti", "AT", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing})
@@ -30,9 +30,9 @@ Public Class ImportTests
 
         Assert.Equal({"C001|Rossi Srl|Via Roma 1|47121|Forlì|FC|Italia|0543 111|0543 112|333 111|info@rossi.it|www.rossi.it|True|RSSMRA80A01D704X|01234567890|Banca Uno|IT60X0542811101000000123456|BPMOIT22|||Buon cliente",
                       "C002|Bianchi|||Cantù||||||||False||||||||",
-                      "C003|Verdi|||||||||||True||||||||"},
+                      "C003|Verdi|||||||||||||||||||"},
                      Sql("SELECT Codice, [Ragione sociale], Indirizzo, CAP, Citta, Provincia, Nazione, Telefono, Fax, Cellulare, Email, Web, AutDatiPers, [Codice fiscale], [Partita IVA], Banca, [Codice IBAN], [Codice BIC], CCIAA, [Registro IVA], Note FROM Clienti ORDER BY ID"))
-        Assert.Equal({"F001|Idro Spa|Torino|09876543210|True|", "F002|Tubi Snc|Bra||True|Consegne il lunedì"},
+        Assert.Equal({"F001|Idro Spa|Torino|09876543210|True|", "F002|Tubi Snc|Bra|||Consegne il lunedì"},
                      Sql("SELECT Codice, [Ragione sociale], Citta, [Partita IVA], AutDatiPers, Note FROM Fornitori ORDER BY ID"))
         Assert.Equal({"T01|Mario Neri|Torino|011 1|347 1|mario@neri.it|||", "T02|Luca Blu|Asti||||||"},
                      Sql("SELECT Codice, [Ragione sociale], Citta, Telefono, Cellulare, Email, Web, Banca, AutDatiPers FROM Collaboratori ORDER BY ID"))
